@@ -20,7 +20,7 @@ done
 gcc -shared -fPIC -o "$stubs/out/modemlines.so" "$stubs/modemlines.c" -ldl
 if [ ! -e /dev/ttyACM0 ]; then
   rm -f /dev/ttyACM0
-  socat -u PTY,link=/dev/ttyACM0,raw,echo=0 "OPEN:$stubs/out/board.received,creat,append" &
+  socat -u PTY,link=/dev/ttyACM0,raw,echo=0 "OPEN:$stubs/out/board.received,creat,append" </dev/null >/dev/null 2>&1 &
   while [ ! -e /dev/ttyACM0 ]; do sleep 0.1; done
 fi
 mkdir -p "/Program Files (x86)/Valmevex Games"
