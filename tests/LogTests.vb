@@ -18,7 +18,6 @@ Public Class LogTests
 
     <Fact>
     Public Sub SaveOutputLogOffersTodayAndWritesTheLog()
-        Form.Button3.PerformClick()
         Form.ComboBox1.SelectedItem = "A0"
         Form.Button3.PerformClick()
         Dim target = Path.Combine(folder, "saved.log")

@@ -68,6 +68,15 @@ Public MustInherit Class MainWindowTest
         Return offeredNames
     End Function
 
+    ''' <summary>Opens the stand-in board on /dev/ttyACM0 (never /dev/ttyS0) at 9600 with Open; returns the messages.</summary>
+    Protected Function OpenBoard() As List(Of String)
+        Form.ComboBox3.SelectedItem = "/dev/ttyACM0"
+        Form.ComboBox4.SelectedItem = "9600"
+        Dim messages = AnswerMessageBox()
+        Form.Button2.PerformClick()
+        Return messages
+    End Function
+
     Protected Function LogLines() As String()
         Return Form.Output.Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
     End Function

@@ -5,14 +5,6 @@ Imports Xunit
 Public Class SerialPortTests
     Inherits MainWindowTest
 
-    Private Function OpenBoard() As List(Of String)
-        Form.ComboBox3.SelectedItem = "/dev/ttyACM0"
-        Form.ComboBox4.SelectedItem = "9600"
-        Dim messages = AnswerMessageBox()
-        Form.Button2.PerformClick()
-        Return messages
-    End Function
-
     <Fact>
     Public Sub PortListHoldsTheMachinesPortsAndTheLabelShowsPortClosed()
         Assert.Equal(My.Computer.Ports.SerialPortNames.ToArray(), Form.ComboBox3.Items.Cast(Of String)().ToArray())

@@ -25,10 +25,7 @@ Public Class StartMenuTests
     Public Sub ArduinoCmdReleasesThePortAndStartsTheTool()
         Dim started = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "out", "arduinocmd.started"))
         Dim before = If(File.Exists(started), File.ReadAllLines(started).Length, 0)
-        Form.ComboBox3.SelectedItem = "/dev/ttyACM0"
-        Form.ComboBox4.SelectedItem = "9600"
-        AnswerMessageBox()
-        Form.Button2.PerformClick()
+        OpenBoard()
         Assert.True(Form.SerialPort1.IsOpen)
 
         Form.ArduinocmdToolStripMenuItem.PerformClick()
