@@ -86,32 +86,36 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Open button. The steps run in order and nothing is caught. If the conversion or Open throws,
-    ''' the later lines do not run: portStat stays False, the label stays red and no open line is
-    ''' logged.
+    ''' Open button. The steps run in order. If the conversion or Open throws, the later lines do not
+    ''' run: the error's message is shown, portStat stays False, the label stays red and no open line
+    ''' is logged.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' SelectedItem is the chosen string from the fixed list, for example "9600", converted to
-        ' Integer at run time. With nothing chosen it is Nothing, which converts to 0, and
-        ' BaudRate only accepts values above zero.
-        SerialPort1.BaudRate = ComboBox4.SelectedItem
-        ' PortName may only be changed while the port is closed. That is why the message below
-        ' asks the user to close the port before picking another one.
-        SerialPort1.PortName = ComboBox3.SelectedItem
-        ' Open fails if another program already holds the port, or if the chosen name no longer
-        ' exists.
-        SerialPort1.Open()
-        ' This is set only after Open has returned, so the label turns green only for a port that
-        ' really opened.
-        portStat = True
-        status()
-        ' Example line: "<now>:  Serial Port was opened with  Name: COM3  Baud: 9600." The double
-        ' spaces are part of the format.
-        Output.AppendText((DateTime.Now & ":  Serial Port was opened with  Name: ") + ComboBox3.SelectedItem + "  Baud: " + ComboBox4.SelectedItem + "." + vbNewLine)
-        serialPortOpen.Play()
-        ' The message is shown after the log line and the sound, so both happen before the user is
-        ' blocked by the dialog.
-        MsgBox("The Port is Open. You must close the Port before you can change COM Ports.")
+        Try
+            ' SelectedItem is the chosen string from the fixed list, for example "9600", converted to
+            ' Integer at run time. With nothing chosen it is Nothing, which converts to 0, and
+            ' BaudRate only accepts values above zero.
+            SerialPort1.BaudRate = ComboBox4.SelectedItem
+            ' PortName may only be changed while the port is closed. That is why the message below
+            ' asks the user to close the port before picking another one.
+            SerialPort1.PortName = ComboBox3.SelectedItem
+            ' Open fails if another program already holds the port, or if the chosen name no longer
+            ' exists.
+            SerialPort1.Open()
+            ' This is set only after Open has returned, so the label turns green only for a port that
+            ' really opened.
+            portStat = True
+            status()
+            ' Example line: "<now>:  Serial Port was opened with  Name: COM3  Baud: 9600." The double
+            ' spaces are part of the format.
+            Output.AppendText((DateTime.Now & ":  Serial Port was opened with  Name: ") + ComboBox3.SelectedItem + "  Baud: " + ComboBox4.SelectedItem + "." + vbNewLine)
+            serialPortOpen.Play()
+            ' The message is shown after the log line and the sound, so both happen before the user is
+            ' blocked by the dialog.
+            MsgBox("The Port is Open. You must close the Port before you can change COM Ports.")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -121,14 +125,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' SerialPort raises ErrorReceived on a thread-pool thread, not the UI thread. The empty
-    ''' parameter list is allowed by VB's relaxed delegate conversion for Handles. The handler only
-    ''' plays a sound and logs. It neither closes the port nor changes portStat, so the label keeps
-    ''' showing "Port Opened".
+    ''' SerialPort raises ErrorReceived on a thread-pool thread, not the UI thread, so the log line is
+    ''' handed to the UI thread with BeginInvoke. The empty parameter list is allowed by VB's relaxed
+    ''' delegate conversion for Handles. The handler only plays a sound and logs. It neither closes
+    ''' the port nor changes portStat, so the label keeps showing "Port Opened".
     ''' </summary>
     Private Sub portError() Handles SerialPort1.ErrorReceived
         serialPortError.Play()
-        Output.AppendText(DateTime.Now & ":  Port Error. Please Restart Arduino Controller." & vbNewLine)
+        Output.BeginInvoke(Sub() Output.AppendText(DateTime.Now & ":  Port Error. Please Restart Arduino Controller." & vbNewLine))
     End Sub
 
     ''' <summary>
@@ -372,8 +376,8 @@ Public Class Form1
         ' SaveFileDialog1_FileOk. It stays in the log even if the user cancels.
         Output.AppendText(DateTime.Now & ":  Arduino Controller's LOG will now be saved." & vbNewLine)
         ' Today's date, converted to text by VB's run-time date conversion, is offered as the file
-        ' name. The dialog's "*.log" filter supplies the extension.
-        SaveFileDialog1.FileName = nowDate
+        ' name, with any "/" date separator made "-" so that it is not read as a folder. The dialog's "*.log" filter supplies the extension.
+        SaveFileDialog1.FileName = CStr(nowDate).Replace("/", "-")
         ' The dialog's result is not used here. Saving happens only in the FileOk handler, which
         ' the dialog raises only when the user confirms a name.
         SaveFileDialog1.ShowDialog()

@@ -1,8 +1,8 @@
 Imports System.IO
 Module methods
     Public Function Is64Bit() As Boolean
-        ' Returns True only when this folder exists on drive C.
-        If Directory.Exists("C:/Program Files (x86)") Then
+        ' Returns True when the operating system is 64-bit.
+        If Environment.Is64BitOperatingSystem Then
             Return True
         Else
             Return False

@@ -25,7 +25,7 @@ Public Class LogTests
 
         Form.SaveOutputLogToolStripMenuItem.PerformClick()
 
-        Assert.Equal({CStr(Date.Today)}, offered)
+        Assert.Equal({CStr(Date.Today).Replace("/", "-")}, offered)
         AssertLastLogged("Arduino Controller's LOG will now be saved.")
         Assert.Equal(2, LogLines().Length)
         Assert.Equal(Form.Output.Text, File.ReadAllText(target))

@@ -8,7 +8,8 @@ Imports Xunit
 ''' <summary>
 ''' Base of the tests that drive the main window: each test gets Form1 as the program creates it,
 ''' the default instance of My.Forms, shown. Modal windows (MsgBox, ShowDialog) are answered from a
-''' Windows Forms timer started before the click, the way a user would answer them.
+''' Windows Forms timer started before the click, the way a user would answer them. A control used
+''' from another thread throws, as under a debugger on Windows.
 ''' </summary>
 Public MustInherit Class MainWindowTest
     Implements IDisposable
@@ -16,6 +17,7 @@ Public MustInherit Class MainWindowTest
     Protected ReadOnly Form As Form1
 
     Protected Sub New()
+        Control.CheckForIllegalCrossThreadCalls = True
         Form = Arduino_Controller.My.MyProject.Forms.Form1
         Form.Show()
     End Sub

@@ -1,4 +1,7 @@
 Imports System.Drawing
+Imports System.IO.Ports
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>The Setup group against the stand-in board on /dev/ttyACM0 (never /dev/ttyS0).</summary>
@@ -26,14 +29,31 @@ Public Class SerialPortTests
     End Sub
 
     <Fact>
-    Public Sub OpenWithoutBaudRateThrowsAndLeavesThePortClosed()
+    Public Sub OpenWithoutBaudRateShowsTheErrorAndLeavesThePortClosed()
         Form.ComboBox3.SelectedItem = "/dev/ttyACM0"
+        Dim messages = AnswerMessageBox()
 
-        Assert.Throws(Of ArgumentOutOfRangeException)(Sub() Form.Button2.PerformClick())
+        Form.Button2.PerformClick()
 
+        Assert.Equal({New ArgumentOutOfRangeException("value").Message}, messages)
         Assert.False(Form.SerialPort1.IsOpen)
         Assert.Equal("Port Closed", Form.Label1.Text)
         Assert.Empty(LogLines())
+    End Sub
+
+    <Fact>
+    Public Sub PortErrorFromThePortsThreadIsLoggedOnTheWindowsThread()
+        OpenBoard()
+        Dim raise = GetType(SerialPort).GetMethod("OnErrorReceived", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim frameError = Activator.CreateInstance(GetType(SerialErrorReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {SerialError.Frame}, Nothing)
+
+        Task.Run(Sub() raise.Invoke(Form.SerialPort1, {frameError})).Wait()
+        Do Until Form.Output.Text.Contains("Port Error")
+            Application.DoEvents()
+        Loop
+
+        AssertLastLogged("Port Error. Please Restart Arduino Controller.")
+        Assert.Equal("Port Opened", Form.Label1.Text)
     End Sub
 
     <Fact>
