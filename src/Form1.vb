@@ -376,7 +376,8 @@ Public Class Form1
         ' SaveFileDialog1_FileOk. It stays in the log even if the user cancels.
         Output.AppendText(DateTime.Now & ":  Arduino Controller's LOG will now be saved." & vbNewLine)
         ' Today's date, converted to text by VB's run-time date conversion, is offered as the file
-        ' name, with any "/" date separator made "-" so that it is not read as a folder. The dialog's "*.log" filter supplies the extension.
+        ' name, with any "/" date separator made "-" so that it is not read as a folder. The dialog's
+        ' "*.log" filter supplies the extension.
         SaveFileDialog1.FileName = CStr(nowDate).Replace("/", "-")
         ' The dialog's result is not used here. Saving happens only in the FileOk handler, which
         ' the dialog raises only when the user confirms a name.
