@@ -1,4 +1,3 @@
-Imports System.IO
 Module methods
     Public Function Is64Bit() As Boolean
         ' Returns True when the operating system is 64-bit.
